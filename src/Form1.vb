@@ -4,7 +4,7 @@ Public Class Form1
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         PictureBox1.BackgroundImage = My.Resources.Convert2
-        Label1.Text = "Step1b:" + Chr(13) + Chr(10) + "Convert the file as shown, without compressing it"
+        Label1.Text = "Step1b:" + vbCrLf + "Convert the file as shown, without compressing it"
 
         Button1.Hide()
 
@@ -13,7 +13,7 @@ Public Class Form1
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         PictureBox1.BackgroundImage = My.Resources.Convert3
-        Label1.Text = "Step1c:" + Chr(13) + Chr(10) + "Save the result as your uncompressed Coldboot file"
+        Label1.Text = "Step1c:" + vbCrLf + "Save the result as your uncompressed Coldboot file"
 
         Button2.Hide()
 

@@ -5,7 +5,7 @@ Public Class Step2
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         PictureBox1.BackgroundImage = My.Resources.Step2b
-        Label1.Text = "Step2b:" + Chr(13) + Chr(10) + "Run SimplyZip, Click External progs, then click ZLIB (pack/unpack)"
+        Label1.Text = "Step2b:" + vbCrLf + "Run SimplyZip, Click External progs, then click ZLIB (pack/unpack)"
 
         ' Hide this button so the next page's button, stacked at the same location, can take the
         ' click.
@@ -16,7 +16,7 @@ Public Class Step2
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         PictureBox1.BackgroundImage = My.Resources.Step2c
-        Label1.Text = "Step2c:" + Chr(13) + Chr(10) + "Click the ... button, then select the file you created in step 1," + Chr(13) + Chr(10) + " make sure Compress is selected, then click start"
+        Label1.Text = "Step2c:" + vbCrLf + "Click the ... button, then select the file you created in step 1," + vbCrLf + " make sure Compress is selected, then click start"
 
         Button2.Hide()
 
